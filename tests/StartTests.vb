@@ -5,7 +5,7 @@ Public Class StartTests
         Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SliderMaze.exe")
         Using app = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .RedirectStandardError = True})
             Dim ended = app.WaitForExit(5000)
-            If Not ended Then Process.GetProcessById(app.Id).Kill()
+            If Not ended Then app.Kill()
             Assert.False(ended, app.StandardError.ReadToEnd())
         End Using
     End Sub
